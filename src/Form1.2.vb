@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' Runs the startup defaults. Assigning a NumericUpDown value outside its Minimum and Maximum
     ''' throws, so the designer ranges must admit every default set here.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         sampleSetPath = "d:\sampleset-creator"
         TBSampleSetPath.Text = sampleSetPath
         sampleSetFolder = "800500"
@@ -23,7 +23,7 @@ Partial Public Class Form1
     ''' Runs every time the main window regains focus, so any open Form2 or Form3 is torn down
     ''' whenever the user returns here.
     ''' </summary>
-    Private Sub Form1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.GotFocus
         Form2.Dispose()
         Form3.Close()
         Form3.Hide()

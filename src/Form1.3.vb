@@ -552,7 +552,7 @@ Partial Public Class Form1
         sampleSetPath = TBSampleSetPath.Text
         ' The trailing backslash lets the three parts be joined without separators. An empty box
         ' still yields "\".
-        If Right(sampleSetPath, 1) <> "\" Then
+        If Strings.Right(sampleSetPath, 1) <> "\" Then
             sampleSetPath = sampleSetPath & "\"
         End If
         ' Each of the three handlers rebuilds fullSamplePath, so it follows whichever part changed
@@ -562,7 +562,7 @@ Partial Public Class Form1
 
     Private Sub NumSampleSetFolder_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumSampleSetFolder.ValueChanged
         sampleSetFolder = NumSampleSetFolder.Value.ToString
-        If Right(sampleSetFolder, 1) <> "\" Then
+        If Strings.Right(sampleSetFolder, 1) <> "\" Then
             sampleSetFolder = sampleSetFolder & "\"
         End If
         fullSamplePath = sampleSetPath & sampleSetFolder & stopFolder
@@ -575,7 +575,7 @@ Partial Public Class Form1
 
     Private Sub TBStopName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBStopName.TextChanged
         stopFolder = TBStopName.Text
-        If Right(stopFolder, 1) <> "\" Then
+        If Strings.Right(stopFolder, 1) <> "\" Then
             stopFolder = stopFolder & "\"
         End If
         fullSamplePath = sampleSetPath & sampleSetFolder & stopFolder
