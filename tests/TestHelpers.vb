@@ -1,0 +1,47 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Module TestHelpers
+
+    ''' <summary>
+    ''' Runs body on a new STA thread, where My.Forms hands out a fresh default Form1; it is shown
+    ''' as the program shows it, so Form1_Load runs first. What body throws is thrown again here.
+    ''' </summary>
+    Sub WithForm1(ByVal body As Action(Of Form1))
+        Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
+        Dim worker As New Threading.Thread(
+            Sub()
+                Try
+                    Dim form As Form1 = SampleSetCreator.My.MyProject.Forms.Form1
+                    form.Show()
+                    body(form)
+                Catch ex As Exception
+                    failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                End Try
+            End Sub)
+        worker.SetApartmentState(Threading.ApartmentState.STA)
+        worker.Start()
+        worker.Join()
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>
+    ''' A new sample-set path under the temporary folder. The program joins the parts of a path with
+    ''' "\", so on Linux a sample lands in the file "path\folder\stop\name" beside it.
+    ''' </summary>
+    Function NewSampleSetPath() As String
+        Return Path.Combine(Path.GetTempPath(), "ssc-" & Guid.NewGuid().ToString("N"))
+    End Function
+
+    Function Int32At(ByVal data() As Byte, ByVal offset As Integer) As Integer
+        Return BitConverter.ToInt32(data, offset)
+    End Function
+
+    Function Int16At(ByVal data() As Byte, ByVal offset As Integer) As Short
+        Return BitConverter.ToInt16(data, offset)
+    End Function
+
+    Function TextAt(ByVal data() As Byte, ByVal offset As Integer) As String
+        Return Text.Encoding.ASCII.GetString(data, offset, 4)
+    End Function
+
+End Module
