@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' Writes a one-second 8 kHz 8-bit stereo test file beside the executable, with 500 Hz on the
     ''' left and 800 Hz on the right.
     ''' </summary>
-    Private Sub btnSinusStereo8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSinusStereo8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSinusStereo8.Click
         Dim i
         Dim Sinus As Double
         Dim valeur As Byte
@@ -126,7 +126,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Writes a one-second 44.1 kHz 16-bit mono test file at 440 Hz beside the executable.
     ''' </summary>
-    Private Sub btnSinusMono16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSinusMono16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSinusMono16.Click
         Dim i
         Dim Sinus As Double
         Dim valeur As Short
@@ -235,7 +235,7 @@ Partial Public Class Form1
     ''' Writes a one-second 44.1 kHz 16-bit mono file mixing 440 Hz with its third harmonic at 1320
     ''' Hz.
     ''' </summary>
-    Private Sub ButtonQuinteMono16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonQuinteMono16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonQuinteMono16.Click
         Dim i
         Dim Sinus As Double
         Dim valeur As Short

@@ -23,6 +23,9 @@ Partial Class Form1
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
         Me.ButtonControlAudio = New System.Windows.Forms.Button
+        Me.btnSinusStereo8 = New System.Windows.Forms.Button
+        Me.btnSinusMono16 = New System.Windows.Forms.Button
+        Me.ButtonQuinteMono16 = New System.Windows.Forms.Button
         Me.PanelH2 = New System.Windows.Forms.Panel
         Me.NumModH2Level = New System.Windows.Forms.NumericUpDown
         Me.Label42 = New System.Windows.Forms.Label
@@ -2675,6 +2678,33 @@ Partial Class Form1
         Me.ButtonControlFile.Text = "Control File Parameters"
         Me.ButtonControlFile.UseVisualStyleBackColor = True
         '
+        'btnSinusStereo8
+        '
+        Me.btnSinusStereo8.Location = New System.Drawing.Point(620, 724)
+        Me.btnSinusStereo8.Name = "btnSinusStereo8"
+        Me.btnSinusStereo8.Size = New System.Drawing.Size(115, 34)
+        Me.btnSinusStereo8.TabIndex = 25
+        Me.btnSinusStereo8.Text = "SinusStereo8.wav"
+        Me.btnSinusStereo8.UseVisualStyleBackColor = True
+        '
+        'btnSinusMono16
+        '
+        Me.btnSinusMono16.Location = New System.Drawing.Point(745, 724)
+        Me.btnSinusMono16.Name = "btnSinusMono16"
+        Me.btnSinusMono16.Size = New System.Drawing.Size(115, 34)
+        Me.btnSinusMono16.TabIndex = 26
+        Me.btnSinusMono16.Text = "SinusMono16.wav"
+        Me.btnSinusMono16.UseVisualStyleBackColor = True
+        '
+        'ButtonQuinteMono16
+        '
+        Me.ButtonQuinteMono16.Location = New System.Drawing.Point(870, 724)
+        Me.ButtonQuinteMono16.Name = "ButtonQuinteMono16"
+        Me.ButtonQuinteMono16.Size = New System.Drawing.Size(115, 34)
+        Me.ButtonQuinteMono16.TabIndex = 27
+        Me.ButtonQuinteMono16.Text = "SinQuinteMono16.wav"
+        Me.ButtonQuinteMono16.UseVisualStyleBackColor = True
+        '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -2682,6 +2712,9 @@ Partial Class Form1
         Me.AutoScroll = True
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(180, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(130, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1073, 812)
+        Me.Controls.Add(Me.btnSinusStereo8)
+        Me.Controls.Add(Me.btnSinusMono16)
+        Me.Controls.Add(Me.ButtonQuinteMono16)
         Me.Controls.Add(Me.ButtonControlFile)
         Me.Controls.Add(Me.ButtonControlAudio)
         Me.Controls.Add(Me.Label80)

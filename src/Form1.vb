@@ -44,4 +44,7 @@ Partial Public Class Form1
     Friend WithEvents RBHarm2357 As RadioButton
     Friend WithEvents RBHarm3578 As RadioButton
     Friend WithEvents Bt_Basson As Button
+    Friend WithEvents btnSinusStereo8 As Button
+    Friend WithEvents btnSinusMono16 As Button
+    Friend WithEvents ButtonQuinteMono16 As Button
 End Class
