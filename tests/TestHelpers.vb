@@ -14,6 +14,7 @@ Module TestHelpers
                     Dim form As Form1 = SampleSetCreator.My.MyProject.Forms.Form1
                     form.Show()
                     body(form)
+                    form.Close()
                 Catch ex As Exception
                     failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                 End Try
