@@ -30,4 +30,17 @@ Public Class PlayTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub PlayOfAMissingSampleShowsNotFoundAndTheProgramGoesOn()
+        WithForm1(
+            Sub(form)
+                form.TBSampleSetPath.Text = NewSampleSetPath()
+                form.NumMidiNoteH1.Value = 64
+                form.ButtonCreateOneSample.PerformClick()
+                File.Delete(fullFileName)
+
+                Assert.Equal(1, PressAndCloseMessageBoxes(form.ButtonPlay))
+            End Sub)
+    End Sub
+
 End Class

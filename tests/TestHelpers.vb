@@ -33,6 +33,25 @@ Module TestHelpers
         Return Path.Combine(Path.GetTempPath(), "ssc-" & Guid.NewGuid().ToString("N"))
     End Function
 
+    ''' <summary>
+    ''' Presses the button and closes each modal box that the handler opens, from a timer that
+    ''' ticks inside the box's modal loop. Returns how many boxes were closed.
+    ''' </summary>
+    Function PressAndCloseMessageBoxes(ByVal button As Button) As Integer
+        Dim closed As Integer = 0
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick,
+                Sub()
+                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        If open.Modal Then open.Close() : closed += 1
+                    Next
+                End Sub
+            closer.Start()
+            button.PerformClick()
+        End Using
+        Return closed
+    End Function
+
     Function Int32At(ByVal data() As Byte, ByVal offset As Integer) As Integer
         Return BitConverter.ToInt32(data, offset)
     End Function

@@ -1,24 +1,13 @@
 Public Class TestToneTests
 
     ''' <summary>
-    ''' Presses the button and closes the message box that the handler ends with, from a timer
-    ''' that ticks inside the box's modal loop. Returns the file the handler names.
+    ''' Presses the button, closes the message box that the handler ends with and returns the file
+    ''' the handler names.
     ''' </summary>
     Private Shared Function PressAndCloseMessage(ByVal button As Button, ByVal fileName As String) As Byte()
-        Dim closed As Integer = 0
         Dim file As String = Application.StartupPath & "\" & fileName
         If IO.File.Exists(file) Then IO.File.Delete(file)
-        Using closer As New Timer With {.Interval = 200}
-            AddHandler closer.Tick,
-                Sub()
-                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                        If open.Modal Then open.Close() : closed += 1
-                    Next
-                End Sub
-            closer.Start()
-            button.PerformClick()
-        End Using
-        Assert.Equal(1, closed)
+        Assert.Equal(1, PressAndCloseMessageBoxes(button))
         Return IO.File.ReadAllBytes(file)
     End Function
 
