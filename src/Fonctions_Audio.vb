@@ -43,10 +43,13 @@ Module Fonctions_Audio
 
         ' The header leaves the file open at the start of the sample data, so create_wave_data
         ' must run directly after it.
-        create_header(FName)
-        create_wave_data()
-
-        FileClose(Fnbr)
+        ' The file is closed even when writing fails, so that it is not left open and locked.
+        Try
+            create_header(FName)
+            create_wave_data()
+        Finally
+            FileClose(Fnbr)
+        End Try
 
 
         Form1.infobox.Text = FName & " is saved, duration = " & duree
@@ -168,9 +171,8 @@ Module Fonctions_Audio
 
             x = envH1data(k) * Math.Cos(((k * theta1) + (LevelMod1 * Math.Sin(k * alpha1)))) + envH2data(k) * Math.Cos(((k * theta2) + (LevelMod2 * Math.Sin(k * alpha2)))) + envH3data(k) * Math.Cos(((k * theta3) + (LevelMod3 * Math.Sin(k * alpha3)))) + envH4data(k) * Math.Cos(k * theta4) + envH5data(k) * Math.Cos(k * theta5)
 
-            ' The sum of the five envelopes must stay within the Short range, or this conversion
-            ' fails instead of clipping.
-            Val = x
+            ' The sum of the five envelopes may pass the Short range, so it is clipped to it.
+            Val = Math.Max(-32768, Math.Min(32767, x))
             ' The samples are kept in memory because compute_Loop_Points searches them after the
             ' whole data chunk is written.
             waveData(k) = Val
@@ -736,8 +738,9 @@ Module Fonctions_Audio
                     next_end_point = waveData(mark_a1 - 1)
 
                     ' This requires the same sign on both sides, so the waveform leaves the loop
-                    ' end in the same direction it enters the loop start.
-                    If previousnextpoint < 0 And next_end_point < 0 Or previousnextpoint > 0 And next_end_point > 0 Then
+                    ' end in the same direction it enters the loop start. A zero before the start,
+                    ' as in a silent sample, gives no direction, and any end point then fits.
+                    If previousnextpoint = 0 Or previousnextpoint < 0 And next_end_point < 0 Or previousnextpoint > 0 And next_end_point > 0 Then
                         zero_endPoint = mark_a1
                         Form1.RTBox.Text = Form1.RTBox.Text + "previous point value " + next_end_point.ToString + vbCrLf
                         Form1.RTBox.Text = Form1.RTBox.Text & "loop end : " & mark_a1.ToString & "   value : " & Int(value) & vbCrLf

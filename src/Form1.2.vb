@@ -13,7 +13,9 @@ Partial Public Class Form1
         NumSampleSetFolder.Value = Val(sampleSetFolder)
         stopFolder = "Stop001"
         TBStopName.Text = stopFolder
-        fullSamplePath = sampleSetPath & sampleSetFolder & "\" & stopFolder & "\"
+        ' The three assignments above ran their TextChanged and ValueChanged handlers, which end each
+        ' part with "\", so the parts are joined as those handlers join them.
+        fullSamplePath = sampleSetPath & sampleSetFolder & stopFolder
         RB8Ft.Checked = True
         Me.Show()
         initialise()

@@ -348,7 +348,7 @@ Partial Public Class Form1
     ''' release lengths for the note in NumMidiNoteH1.
     ''' </summary>
     Private Sub Create_New_Sample()
-        Dim defaultNote As Integer
+        Dim defaultNote As Double
         Dim j As Object
         Dim noteOffset As Object
         Dim sampleNote As String = ""
@@ -356,8 +356,8 @@ Partial Public Class Form1
         noteMidi = Convert.ToByte(NumMidiNoteH1.Value)
         noteOffset = noteMidi - 69
         ' Equal temperament with note 69 at freqRoot, each semitone multiplying by 2^(1/12). With
-        ' freqRoot 440, note 60 gives 440 × 2^(-9/12) = 261.63, stored as 262 because defaultNote
-        ' is an Integer. Every harmonic below builds on that rounded value.
+        ' freqRoot 440, note 60 gives 440 × 2^(-9/12) = 261.63. Every harmonic below builds on
+        ' that unrounded value.
         defaultNote = freqRoot * ((1.0594630943592953) ^ noteOffset)
         TBFreqH1.Text = defaultNote.ToString
 

@@ -65,9 +65,9 @@ Partial Public Class Form1
         harmonic(1).detune = NumH1Detune.Value / 10
         noteMidi = NumMidiNoteH1.Value
         ' 1.0594630943592953 is the twelfth root of 2, one equal-tempered semitone, so MIDI note
-        ' 69 gives freqRoot and note 81 gives twice freqRoot. Storing into an Integer rounds to
-        ' whole Hz before the rank multiplies it.
-        Dim freq As Integer = freqRoot * 1.0594630943592953 ^ (noteMidi - 69)
+        ' 69 gives freqRoot and note 81 gives twice freqRoot. It is kept unrounded, as
+        ' Create_New_Sample keeps it, so every harmonic stays in tune.
+        Dim freq As Double = freqRoot * 1.0594630943592953 ^ (noteMidi - 69)
         ' Detune is the control value divided by 10, then added as hundredths of a rank. A control
         ' value of 5 gives detune 0.5 and a factor of rank + 0.005.
         harmonic(1).frequency = freq * (harmonic(1).rank + harmonic(1).detune / 100)
@@ -78,14 +78,14 @@ Partial Public Class Form1
         noteMidi = NumMidiNoteH1.Value
         ' The base frequency always comes from H1's MIDI note, whichever harmonic is being
         ' detuned.
-        Dim freq As Integer = freqRoot * 1.0594630943592953 ^ (noteMidi - 69)
+        Dim freq As Double = freqRoot * 1.0594630943592953 ^ (noteMidi - 69)
         harmonic(2).frequency = freq * (harmonic(2).rank + harmonic(2).detune / 100)
     End Sub
     Private Sub NumH3Detune_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles NumH3Detune.ValueChanged
         harmonic(3).detune = NumH3Detune.Value / 10
         noteMidi = NumMidiNoteH1.Value
-        Dim freq As Integer = freqRoot * 1.0594630943592953 ^ (noteMidi - 69)
+        Dim freq As Double = freqRoot * 1.0594630943592953 ^ (noteMidi - 69)
         harmonic(3).frequency = freq * (harmonic(3).rank + harmonic(3).detune / 100)
     End Sub
 

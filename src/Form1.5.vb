@@ -88,6 +88,8 @@ Partial Public Class Form1
         ZEROStart1 = New Point(CInt(x), 0)
         ZEROStart2 = New Point(CInt(x), 120)
         Graphic.DrawLine(PenSustain, ZEROStart1, ZEROStart2)
+        myPen.Dispose() : PenGrid.Dispose() : PenCurveAttack1.Dispose() : PenSustain.Dispose()
+        Graphic.Dispose()
 
     End Sub
     Private Sub update_display()
@@ -125,20 +127,21 @@ Partial Public Class Form1
         ' envelopes 4 and 5 draw a fresh one.
         fact = (Rnd() * 3) + 1
         ' The result keeps its fraction, up to just under 200. The control's DecimalPlaces and
-        ' Maximum must allow this, or the assignment throws.
+        ' Maximum must allow this, or the assignment throws. Each Duration96 divides the fresh
+        ' Duration36's span above the minimum of 10 by fact, so it lies between 10 and Duration36.
         NumEnv1Duration36.Value = CDec(80 + Rnd() * 120)
-        NumEnv1Duration96.Value = CDec(10 + (NumEnv1Duration96.Value / fact))
+        NumEnv1Duration96.Value = CDec(10 + ((NumEnv1Duration36.Value - 10) / fact))
         NumEnv2Duration36.Value = CDec(80 + Rnd() * 120)
-        NumEnv2Duration96.Value = CDec(10 + (NumEnv2Duration96.Value / fact))
+        NumEnv2Duration96.Value = CDec(10 + ((NumEnv2Duration36.Value - 10) / fact))
         ' Envelope 3 starts lower than 1 and 2 but keeps the same upper bound of 200.
         NumEnv3Duration36.Value = CDec(60 + Rnd() * 140)
-        NumEnv3Duration96.Value = CDec(10 + (NumEnv3Duration96.Value / fact))
+        NumEnv3Duration96.Value = CDec(10 + ((NumEnv3Duration36.Value - 10) / fact))
         fact = (Rnd() * 3) + 1
         ' Envelopes 4 and 5 have the widest spread, from 50 up to 200.
         NumEnv4Duration36.Value = CDec(50 + Rnd() * 150)
-        NumEnv4Duration96.Value = CDec(10 + (NumEnv4Duration96.Value / fact))
+        NumEnv4Duration96.Value = CDec(10 + ((NumEnv4Duration36.Value - 10) / fact))
         NumEnv5Duration36.Value = CDec(50 + Rnd() * 150)
-        NumEnv5Duration96.Value = CDec(10 + (NumEnv5Duration96.Value / fact))
+        NumEnv5Duration96.Value = CDec(10 + ((NumEnv5Duration36.Value - 10) / fact))
 
     End Sub
     ''' <summary>

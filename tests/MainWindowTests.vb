@@ -9,10 +9,13 @@ Public Class MainWindowTests
         WithForm1(
             Sub(form)
                 form.NumMidiNoteH1.Value = 60
-                ' 440 × 2^(-9/12) = 261.63, kept as 262.
-                Assert.Equal({"262", "524", "786", "1048", "1310"},
+                ' 440 × 2^(-9/12) = 261.63, not rounded to whole Hz.
+                Dim c4 As Double = 440 * 1.0594630943592953 ^ -9
+                Assert.Equal(261.63, c4, 2)
+                Dim frequencies() As Double = {c4, 2 * c4, 3 * c4, 4 * c4, 5 * c4}
+                Assert.Equal(frequencies.Select(Function(f) CStr(f)),
                              {form.TBFreqH1.Text, form.TBFreqH2.Text, form.TBFreqH3.Text, form.TBFreqH4.Text, form.TBFreqH5.Text})
-                Assert.Equal({262.0, 524.0, 786.0, 1048.0, 1310.0}, harmonic.Skip(1).Select(Function(h) h.frequency))
+                Assert.Equal(frequencies, harmonic.Skip(1).Select(Function(h) h.frequency))
                 Assert.Equal("060-C.wav", form.LabelFileName.Text)
                 Assert.Equal("060-C.wav", sampleName)
                 ' 36 semitones below note 96: attack 100 + 36 × 100 / 60, release 60 + 36 × 2.
@@ -73,6 +76,21 @@ Public Class MainWindowTests
                 ' Only H1 sounds: its sustain peaks at its level, 100 × 50.
                 Dim peak As Integer = waveData.Skip(20000).Take(1000).Max(Function(v) Math.Abs(CInt(v)))
                 Assert.InRange(peak, 4990, 5000)
+                ' Harmonics at their highest amplitudes and full volume pass the 16-bit range and are
+                ' clipped to it.
+                form.NumVolume.Value = 100
+                For Each amplitude In {form.NumAmplitude2, form.NumAmplitude3, form.NumAmplitude4, form.NumAmplitude5}
+                    amplitude.Value = amplitude.Maximum
+                Next
+                form.ButtonCreateOneSample.PerformClick()
+                Assert.Equal(32767, waveData.Skip(20000).Take(1000).Max(Function(v) CInt(v)))
+                ' With every amplitude at zero the sample is silent and still gets its loop points.
+                For Each amplitude In {form.NumAmplitude1, form.NumAmplitude2, form.NumAmplitude3, form.NumAmplitude4, form.NumAmplitude5}
+                    amplitude.Value = 0
+                Next
+                form.ButtonCreateOneSample.PerformClick()
+                Assert.Equal({8860, 2 * 44100 - 8860 - 4410}, {zero_startPoint, zero_endPoint})
+                Assert.Equal(44 + 176400 + 68 + 36, New FileInfo(fullFileName).Length)
             End Sub)
     End Sub
 
@@ -172,6 +190,10 @@ Public Class MainWindowTests
                     Tuple.Create(form.Bt_trompette, "Trompette 8", form.RB8Ft, 100, form.RBHarm2478),
                     Tuple.Create(form.Bt_Clairon, "Clairon 4", form.RB4Ft, 80, form.RBHarm2345),
                     Tuple.Create(form.Bt_prestant, "Prestant 4", form.RB4Ft, 70, form.RBHarm2345)}
+                ' A preset's note-96 durations follow its fresh note-36 durations, not the old ones.
+                For n As Integer = 1 To 5
+                    Num(form, "NumEnv" & n & "Duration96").Value = 10
+                Next
                 For Each preset In presets
                     preset.Item1.PerformClick()
                     Assert.Equal(preset.Item2, form.TBStopName.Text)
@@ -180,6 +202,10 @@ Public Class MainWindowTests
                     Assert.InRange(attack(4).level1, 20, 40)
                     Assert.Equal(CDec(attack(4).level1), form.NumEnv4Level1.Value)
                     Assert.InRange(form.NumEnv2Duration36.Value, 80D, 200D)
+                    For n As Integer = 1 To 5
+                        Dim duration36 As Decimal = Num(form, "NumEnv" & n & "Duration36").Value
+                        Assert.InRange(Num(form, "NumEnv" & n & "Duration96").Value, 10 + (duration36 - 10) / 4, duration36)
+                    Next
                     Dim fileName As String = setPath & "\800500\" & preset.Item2 & "\069-A.wav"
                     Assert.Equal(fileName, fullFileName)
                     Assert.Equal(44 + 176400 + 68 + 36, New FileInfo(fileName).Length)

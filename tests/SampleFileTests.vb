@@ -44,7 +44,7 @@ Public Class SampleFileTests
                 ' 180 and 60 give 114.
                 Assert.Equal("145", form.TBEnv1Duration.Text)
                 Assert.Equal("114", form.TBH1Release.Text)
-                Assert.Equal("d:\sampleset-creator\800500\\Stop001\\069-A.wav", fullFileName)
+                Assert.Equal("d:\sampleset-creator\800500\Stop001\069-A.wav", fullFileName)
                 AssertSampleFile(fullFileName, 2)
             End Sub)
     End Sub
