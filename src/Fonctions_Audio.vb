@@ -9,7 +9,7 @@ Module Fonctions_Audio
     ''' Samples are always written as Short, so BitR must stay 16 for the data to match the header.
     ''' </summary>
     Public BitR As Short = 16
-    Dim MS As Short = 1
+    Dim Channels As Short = 1
     Dim FreqH1, FreqH2, FreqH3, FreqH4, FreqH5 As Object
     Dim amplH1, amplH2, amplH3, amplH4, amplH5 As Short
     ''' <summary>
@@ -65,23 +65,23 @@ Module Fonctions_Audio
         Dim fmt_ckID As String = "fmt "
         Dim fmt_cksize As Integer = 16
         Dim wave_type_format As Short = 1
-        Dim nbr_of_channel As Short = Ms
+        Dim nbr_of_channel As Short = Channels
         Dim sample_per_second As Integer = SampleRate
         ' For mono 16-bit audio this is 1 * 44100 * 2 = 88200 bytes per second, with a block align
         ' of 2.
-        Dim Byte_per_second As Integer = Ms * SampleRate * (BitR / 8)
-        Dim block_align As Short = Ms * (BitR / 8)
+        Dim Byte_per_second As Integer = Channels * SampleRate * (BitR / 8)
+        Dim block_align As Short = Channels * (BitR / 8)
         Dim BitsPerSample As Short = BitR
         Dim data_ID As String = "data"
         Dim data_cksize As Integer
 
         ' compute variables
-        data_cksize = (Ms * (BitR / 8)) * (SampleRate) * sampleDuration
+        data_cksize = (Channels * (BitR / 8)) * (SampleRate) * sampleDuration
         data_Length = data_cksize
         dataBlocklength = data_cksize
         ' This is the whole number of seconds shown in the info box, for example 264600 / 88200 =
         ' 3.
-        Duree = data_cksize / Byte_per_second
+        duree = data_cksize / Byte_per_second
         ' The RIFF size excludes its own 8-byte id and size field; 44 is the length of the
         ' canonical header written below.
         cksize = data_cksize + 44 - 8
@@ -124,17 +124,17 @@ Module Fonctions_Audio
     End Sub
     Public Sub create_wave_data()
 
-        FreqH1 = Harmonic(1).frequency
-        FreqH2 = Harmonic(2).frequency
-        FreqH3 = Harmonic(3).frequency
-        FreqH4 = Harmonic(4).frequency
-        FreqH5 = Harmonic(5).frequency
+        FreqH1 = harmonic(1).frequency
+        FreqH2 = harmonic(2).frequency
+        FreqH3 = harmonic(3).frequency
+        FreqH4 = harmonic(4).frequency
+        FreqH5 = harmonic(5).frequency
 
-        amplH1 = Harmonic(1).level
-        amplH2 = Harmonic(2).level
-        amplH3 = Harmonic(3).level
-        amplH4 = Harmonic(4).level
-        amplH5 = Harmonic(5).level
+        amplH1 = harmonic(1).level
+        amplH2 = harmonic(2).level
+        amplH3 = harmonic(3).level
+        amplH4 = harmonic(4).level
+        amplH5 = harmonic(5).level
 
         ' compute Enveloppes
         compute_Enveloppes()
@@ -187,30 +187,30 @@ Module Fonctions_Audio
 
     End Sub
 
-    Private Sub add_loop(ByVal k1 As Integer)
+    Private Sub add_loop(ByVal fileNumber As Integer)
 
         ' find optimal zero point
         compute_Loop_Points()
 
         ' create loop start & end point
-        FilePut(k1, "smpl", , False)
-        FilePut(k1, Chr(60) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, "smpl", , False)
+        FilePut(fileNumber, Chr(60) & Chr(0) & Chr(0) & Chr(0), , False)
 
-        FilePut(k1, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
 
-        FilePut(k1, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
 
-        FilePut(k1, Chr(147) & "X" & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(147) & "X" & Chr(0) & Chr(0), , False)
 
-        FilePut(k1, Chr(60) & Chr(0) & Chr(0) & Chr(0), , False)
-        FilePut(k1, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
-        FilePut(k1, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
-        FilePut(k1, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(60) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
 
-        FilePut(k1, Chr(1) & Chr(0) & Chr(0) & Chr(0), , False)
-        FilePut(k1, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
-        FilePut(k1, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
-        FilePut(k1, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(1) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
 
         ' send loop start hexa at both 0 + 1 byte
 
@@ -218,7 +218,7 @@ Module Fonctions_Audio
 
         loopStartLSB = (zero_startPoint And &HFF)
 
-        FilePut(k1, Chr(loopStartLSB) & Chr(loopStartMSB) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(loopStartLSB) & Chr(loopStartMSB) & Chr(0) & Chr(0), , False)
 
         ' send loop end hexa in 3 bytes
         loopEndXSB = ((zero_endPoint And &HFF0000) / &H100) / &H100
@@ -227,12 +227,12 @@ Module Fonctions_Audio
 
         loopEndLSB = (zero_endPoint And &HFF)
 
-        FilePut(k1, Chr(loopEndLSB) & Chr(loopEndMSB) & Chr(loopEndXSB) & Chr(0), , False)
+        FilePut(fileNumber, Chr(loopEndLSB) & Chr(loopEndMSB) & Chr(loopEndXSB) & Chr(0), , False)
 
         ' end smpl part
-        FilePut(k1, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
 
-        FilePut(k1, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
+        FilePut(fileNumber, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False)
 
         Form1.RTBox.Text = Form1.RTBox.Text + "Loop Start : " + Hex(loopStartMSB) + Hex(loopStartLSB) + vbCrLf
         Form1.RTBox.Text = Form1.RTBox.Text + "Loop End   : " + Hex(loopEndXSB) + Hex(loopEndMSB) + Hex(loopEndLSB) + vbCrLf
@@ -242,7 +242,7 @@ Module Fonctions_Audio
     ''' Appends a cue chunk with one cue point at marker_EndPoint, where the release begins. The
     ''' offset is written both as position and as sample offset.
     ''' </summary>
-    Private Sub add_marker(ByVal k1 As Integer)
+    Private Sub add_marker(ByVal fileNumber As Integer)
 
         ' send marker_EndPoint hexa in 3 bytes
         markerEndXSB = ((marker_EndPoint And &HFF0000) / &H100) / &H100
@@ -250,15 +250,15 @@ Module Fonctions_Audio
         markerEndLSB = (marker_EndPoint And &HFF)
 
         ' create marker start & end point
-        FilePut(k1, "cue ", , False)
-        FilePut(k1, Chr(28) & Chr(0) & Chr(0) & Chr(0), , False) ' length of the cue chunk (28 bytes)
-        FilePut(k1, Chr(1) & Chr(0) & Chr(0) & Chr(0), , False) ' number of markers
-        FilePut(k1, Chr(1) & Chr(0) & Chr(0) & Chr(0), , False) ' id 1 
-        FilePut(k1, Chr(markerEndLSB) & Chr(markerEndMSB) & Chr(markerEndXSB) & Chr(0), , False) ' position
-        FilePut(k1, "data", , False) ' data chunk
-        FilePut(k1, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False) ' start pt in the data chunk
-        FilePut(k1, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False) ' block number
-        FilePut(k1, Chr(markerEndLSB) & Chr(markerEndMSB) & Chr(markerEndXSB) & Chr(0), , False) ' sample offset
+        FilePut(fileNumber, "cue ", , False)
+        FilePut(fileNumber, Chr(28) & Chr(0) & Chr(0) & Chr(0), , False) ' length of the cue chunk (28 bytes)
+        FilePut(fileNumber, Chr(1) & Chr(0) & Chr(0) & Chr(0), , False) ' number of markers
+        FilePut(fileNumber, Chr(1) & Chr(0) & Chr(0) & Chr(0), , False) ' id 1 
+        FilePut(fileNumber, Chr(markerEndLSB) & Chr(markerEndMSB) & Chr(markerEndXSB) & Chr(0), , False) ' position
+        FilePut(fileNumber, "data", , False) ' data chunk
+        FilePut(fileNumber, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False) ' start pt in the data chunk
+        FilePut(fileNumber, Chr(0) & Chr(0) & Chr(0) & Chr(0), , False) ' block number
+        FilePut(fileNumber, Chr(markerEndLSB) & Chr(markerEndMSB) & Chr(markerEndXSB) & Chr(0), , False) ' sample offset
 
 
     End Sub
@@ -296,7 +296,7 @@ Module Fonctions_Audio
         compute_Attack(1)
 
         For k = locatorAtk To last_E
-            envH1data(k) = Harmonic(1).level
+            envH1data(k) = harmonic(1).level
         Next k
 
         compute_release(1)
@@ -304,7 +304,7 @@ Module Fonctions_Audio
         compute_Attack(2)
 
         For k = locatorAtk To last_E
-            envH2data(k) = Harmonic(2).level
+            envH2data(k) = harmonic(2).level
         Next k
 
         compute_release(2)
@@ -312,7 +312,7 @@ Module Fonctions_Audio
         compute_Attack(3)
 
         For k = locatorAtk To last_E
-            envH3data(k) = Harmonic(3).level
+            envH3data(k) = harmonic(3).level
         Next k
 
         compute_release(3)
@@ -320,14 +320,14 @@ Module Fonctions_Audio
         compute_Attack(4)
 
         For k = locatorAtk To last_E
-            envH4data(k) = Harmonic(4).level
+            envH4data(k) = harmonic(4).level
         Next k
         compute_release(4)
 
         compute_Attack(5)
 
         For k = locatorAtk To last_E
-            envH5data(k) = Harmonic(5).level
+            envH5data(k) = harmonic(5).level
         Next k
         compute_release(5)
 
@@ -356,10 +356,10 @@ Module Fonctions_Audio
         ' ms gives 4410 samples per segment.
         NS_length = release(harm).duration * 44.1 / 4
 
-        diff1 = Harmonic(harm).level
-        diff2 = ((Harmonic(harm).level * release(harm).level1) / 100)
-        diff3 = ((Harmonic(harm).level * release(harm).level2) / 100)
-        diff4 = ((Harmonic(harm).level * release(harm).level3) / 100)
+        diff1 = harmonic(harm).level
+        diff2 = ((harmonic(harm).level * release(harm).level1) / 100)
+        diff3 = ((harmonic(harm).level * release(harm).level2) / 100)
+        diff4 = ((harmonic(harm).level * release(harm).level3) / 100)
         diff5 = 0
 
         locatorRel = marker_EndPoint
@@ -463,14 +463,14 @@ Module Fonctions_Audio
 
 
         'Attack
-        BA_length = Attack(harm).duration * 44.1 / 6
+        BA_length = attack(harm).duration * 44.1 / 6
 
-        diff1 = (Harmonic(harm).level * Attack(harm).level1) / 100
-        diff2 = (Harmonic(harm).level * Attack(harm).level2) / 100
-        diff3 = (Harmonic(harm).level * Attack(harm).level3) / 100
-        diff4 = (Harmonic(harm).level * Attack(harm).level4) / 100
-        diff5 = (Harmonic(harm).level * Attack(harm).level5) / 100
-        diff6 = Harmonic(harm).level
+        diff1 = (harmonic(harm).level * attack(harm).level1) / 100
+        diff2 = (harmonic(harm).level * attack(harm).level2) / 100
+        diff3 = (harmonic(harm).level * attack(harm).level3) / 100
+        diff4 = (harmonic(harm).level * attack(harm).level4) / 100
+        diff5 = (harmonic(harm).level * attack(harm).level5) / 100
+        diff6 = harmonic(harm).level
 
 
         delta = diff1 / BA_length

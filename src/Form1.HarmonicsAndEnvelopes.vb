@@ -94,59 +94,59 @@ Partial Public Class Form1
         ' CheckedChanged fires for the button being cleared as well as the one being set. One
         ' click therefore runs this twice: first it reapplies the old set's ranks and rebuilds,
         ' then it applies the new set and rebuilds again. Harmonic 1's rank is never changed here.
-        Dim radbutton As Object = sender.name
+        Dim senderName As Object = sender.name
 
-        If radbutton = "RBHarm2345" Then
+        If senderName = "RBHarm2345" Then
             harmonic(2).rank = 2 : harmonic(3).rank = 3 : harmonic(4).rank = 4 : harmonic(5).rank = 5
             LabelH2Rank.Text = "H2 Harmonic 2" : LabelH3Rank.Text = "H3 Harmonic 3"
             LabelH4Rank.Text = "H4 Harmonic 4" : LabelH5Rank.Text = "H5 Harmonic 5"
 
-        ElseIf radbutton = "RBHarm2467" Then
+        ElseIf senderName = "RBHarm2467" Then
             harmonic(2).rank = 2 : harmonic(3).rank = 4 : harmonic(4).rank = 6 : harmonic(5).rank = 7
             LabelH2Rank.Text = "H2 Harmonic 2" : LabelH3Rank.Text = "H4 Harmonic 4"
             LabelH4Rank.Text = "H6 Harmonic 6" : LabelH5Rank.Text = "H7 Harmonic 7"
 
-        ElseIf radbutton = "RBHarm2356" Then
+        ElseIf senderName = "RBHarm2356" Then
             harmonic(2).rank = 2 : harmonic(3).rank = 3 : harmonic(4).rank = 5 : harmonic(5).rank = 6
             LabelH2Rank.Text = "H2 Harmonic 2" : LabelH3Rank.Text = "H3 Harmonic 3"
             LabelH4Rank.Text = "H5 Harmonic 5" : LabelH5Rank.Text = "H6 Harmonic 6"
 
-        ElseIf radbutton = "RBHarm2357" Then
+        ElseIf senderName = "RBHarm2357" Then
             harmonic(2).rank = 2 : harmonic(3).rank = 3 : harmonic(4).rank = 5 : harmonic(5).rank = 7
             LabelH2Rank.Text = "H2 Harmonic 2" : LabelH3Rank.Text = "H3 Harmonic 3"
             LabelH4Rank.Text = "H5 Harmonic 5" : LabelH5Rank.Text = "H7 Harmonic 7"
 
-        ElseIf radbutton = "RBHarm3457" Then
+        ElseIf senderName = "RBHarm3457" Then
             harmonic(2).rank = 3 : harmonic(3).rank = 4 : harmonic(4).rank = 5 : harmonic(5).rank = 7
             LabelH2Rank.Text = "H3 Harmonic 3" : LabelH3Rank.Text = "H4 Harmonic 4"
             LabelH4Rank.Text = "H5 Harmonic 5" : LabelH5Rank.Text = "H7 Harmonic 7"
 
-        ElseIf radbutton = "RBHarm3467" Then
+        ElseIf senderName = "RBHarm3467" Then
             harmonic(2).rank = 3 : harmonic(3).rank = 4 : harmonic(4).rank = 6 : harmonic(5).rank = 7
             LabelH2Rank.Text = "H3 Harmonic 3" : LabelH3Rank.Text = "H4 Harmonic 4"
             LabelH4Rank.Text = "H6 Harmonic 6" : LabelH5Rank.Text = "H7 Harmonic 7"
 
-        ElseIf radbutton = "RBHarm3567" Then
+        ElseIf senderName = "RBHarm3567" Then
             harmonic(2).rank = 3 : harmonic(3).rank = 5 : harmonic(4).rank = 6 : harmonic(5).rank = 7
             LabelH2Rank.Text = "H3 Harmonic 3" : LabelH3Rank.Text = "H5 Harmonic 5"
             LabelH4Rank.Text = "H6 Harmonic 6" : LabelH5Rank.Text = "H7 Harmonic 7"
 
-        ElseIf radbutton = "RBHarm3579" Then
+        ElseIf senderName = "RBHarm3579" Then
             harmonic(2).rank = 3 : harmonic(3).rank = 5 : harmonic(4).rank = 7 : harmonic(5).rank = 9
             LabelH2Rank.Text = "H3 Harmonic 3" : LabelH3Rank.Text = "H5 Harmonic 5"
             LabelH4Rank.Text = "H7 Harmonic 7" : LabelH5Rank.Text = "H9 Harmonic 9"
 
-        ElseIf radbutton = "RBHarm4578" Then
+        ElseIf senderName = "RBHarm4578" Then
             harmonic(2).rank = 4 : harmonic(3).rank = 5 : harmonic(4).rank = 7 : harmonic(5).rank = 8
             LabelH2Rank.Text = "H4 Harmonic 4" : LabelH3Rank.Text = "H5 Harmonic 5"
             LabelH4Rank.Text = "H7 Harmonic 7" : LabelH5Rank.Text = "H8 Harmonic 8"
 
-        ElseIf radbutton = "RBHarm2478" Then
+        ElseIf senderName = "RBHarm2478" Then
             harmonic(2).rank = 2 : harmonic(3).rank = 4 : harmonic(4).rank = 7 : harmonic(5).rank = 8
             LabelH2Rank.Text = "H2 Harmonic 2" : LabelH3Rank.Text = "H4 Harmonic 4"
             LabelH4Rank.Text = "H7 Harmonic 7" : LabelH5Rank.Text = "H8 Harmonic 8"
 
-        ElseIf radbutton = "RBHarm3578" Then
+        ElseIf senderName = "RBHarm3578" Then
             harmonic(2).rank = 3 : harmonic(3).rank = 5 : harmonic(4).rank = 7 : harmonic(5).rank = 8
             LabelH2Rank.Text = "H3 Harmonic 3" : LabelH3Rank.Text = "H5 Harmonic 5"
             LabelH4Rank.Text = "H7 Harmonic 7" : LabelH5Rank.Text = "H8 Harmonic 8"
@@ -161,13 +161,13 @@ Partial Public Class Form1
     Handles NumModH1Level.ValueChanged, NumModH2Level.ValueChanged, NumModH3Level.ValueChanged
         ' The sender's Name is read late-bound and matched as a string. Only H1 to H3 have
         ' modulation level controls.
-        Dim radbutton As Object = sender.name
+        Dim senderName As Object = sender.name
 
-        If radbutton = "NumModH1Level" Then
+        If senderName = "NumModH1Level" Then
             harmonic(1).modLevel = NumModH1Level.Value
-        ElseIf radbutton = "NumModH2Level" Then
+        ElseIf senderName = "NumModH2Level" Then
             harmonic(2).modLevel = NumModH2Level.Value
-        ElseIf radbutton = "NumModH3Level" Then
+        ElseIf senderName = "NumModH3Level" Then
             harmonic(3).modLevel = NumModH3Level.Value
         End If
     End Sub
@@ -336,7 +336,7 @@ Partial Public Class Form1
         compute_release_Length()
     End Sub
 
-    Private Sub ButtonDrawEnvelopp(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub ButtonDrawEnv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles ButtonDrawEnv.Click
         draw_envelopp()
     End Sub

@@ -9,8 +9,8 @@ Partial Public Class Form1
         Dim i
         Dim Sinus As Double
         Dim valeur As Byte
-        Dim gaucheValeur As Double
-        Dim droiteValeur As Double
+        Dim DeltaL As Double
+        Dim DeltaR As Double
 
         ' sauvegarde de 8KHz 8 bits stereo signal total de 2 canaux sinus 
         Dim voiceL As Integer = 500 '500Hz
@@ -98,23 +98,23 @@ Partial Public Class Form1
         FilePut(fs, Subchunk2Len)
 
         'Remplissage du tampon audio avec un signal sinusoidal
-        Dim temp
+        Dim IndexMax
         ' 8000 frames of two bytes each give 16000 bytes, which must equal Subchunk2Len for the
         ' header to match the data.
-        temp = SampleRate * iDuree ' nombre d'échantillons par canal
+        IndexMax = SampleRate * iDuree ' nombre d'échantillons par canal
         ' Phase step per sample in radians: 6.28 × 500 / 8000 = 0.3925.
-        gaucheValeur = 6.28 * voiceL / iSampleRate ' delta = 2*Pi/(SampleRate)
-        droiteValeur = 6.28 * voiceR / iSampleRate
+        DeltaL = 6.28 * voiceL / iSampleRate ' delta = 2*Pi/(SampleRate)
+        DeltaR = 6.28 * voiceR / iSampleRate
         ' pour emission sur 8 bits non signes, pas d'amplification != 0 et pas plus de 255
-        For i = 0 To temp - 1
-            Sinus = 127 * Math.Sin(i * gaucheValeur) ' on amplitifie la valeur de -127 a 127
+        For i = 0 To IndexMax - 1
+            Sinus = 127 * Math.Sin(i * DeltaL) ' on amplitifie la valeur de -127 a 127
             ' Stays within 0 to 254. A value outside 0 to 255 would make the Byte conversion throw
             ' OverflowException.
             valeur = Sinus + 127 ' pour avoir une valeur positive de 0 a 254 comme Byte
             ' A left sample then a right sample form one frame, so swapping the writes swaps the
             ' channels.
             FilePut(fs, valeur)
-            Sinus = 127 * Math.Sin(i * droiteValeur) ' on amplitifie la valeur de -127 a 127
+            Sinus = 127 * Math.Sin(i * DeltaR) ' on amplitifie la valeur de -127 a 127
             valeur = Sinus + 127 ' pour avoir une valeur positive de 0 a 254 comme Byte
             FilePut(fs, valeur)
         Next
