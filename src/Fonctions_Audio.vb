@@ -148,20 +148,20 @@ Module Fonctions_Audio
         Dim length As Object = SampleRate * sampleDuration
 
         ' compute Frequency
-        theta1 = (6.283185307179586 * FreqH1) / SampleRate
-        theta2 = (6.283185307179586 * FreqH2) / SampleRate
-        theta3 = (6.283185307179586 * FreqH3) / SampleRate
-        theta4 = (6.283185307179586 * FreqH4) / SampleRate
-        theta5 = (6.283185307179586 * FreqH5) / SampleRate
+        theta1 = (2 * Math.PI * FreqH1) / SampleRate
+        theta2 = (2 * Math.PI * FreqH2) / SampleRate
+        theta3 = (2 * Math.PI * FreqH3) / SampleRate
+        theta4 = (2 * Math.PI * FreqH4) / SampleRate
+        theta5 = (2 * Math.PI * FreqH5) / SampleRate
 
         ' compute modFrequency 
-        Dim alpha1 As Double = ((6.283185307179586 * harmonic(1).modFrequency) / SampleRate)
+        Dim alpha1 As Double = ((2 * Math.PI * harmonic(1).modFrequency) / SampleRate)
         Dim LevelMod1 As Single = harmonic(1).modLevel / 10
 
-        Dim alpha2 As Double = ((6.283185307179586 * harmonic(2).modFrequency) / SampleRate)
+        Dim alpha2 As Double = ((2 * Math.PI * harmonic(2).modFrequency) / SampleRate)
         Dim LevelMod2 As Single = harmonic(2).modLevel / 40
 
-        Dim alpha3 As Double = ((6.283185307179586 * harmonic(3).modFrequency) / SampleRate)
+        Dim alpha3 As Double = ((2 * Math.PI * harmonic(3).modFrequency) / SampleRate)
         Dim LevelMod3 As Single = harmonic(3).modLevel / 40
 
         ' Fill up wave data and send data to file
@@ -344,12 +344,9 @@ Module Fonctions_Audio
         release(harm).level2 = 20
         release(harm).level3 = 10
 
-        Dim E_last As Integer
-        E_last = (SampleRate * sampleDuration) - 1
-
         Dim j As Integer
         Dim Inc As Object
-        Dim diff1, diff2, diff3, diff4, diff5 As Short
+        Dim diff1, diff2, diff3, diff4 As Short
 
         Dim NS_length As Integer
         ' Each segment lasts a quarter of the release duration in milliseconds. For example, 400
@@ -360,15 +357,12 @@ Module Fonctions_Audio
         diff2 = ((harmonic(harm).level * release(harm).level1) / 100)
         diff3 = ((harmonic(harm).level * release(harm).level2) / 100)
         diff4 = ((harmonic(harm).level * release(harm).level3) / 100)
-        diff5 = 0
 
         locatorRel = marker_EndPoint
 
         release(1).startpoint = marker_EndPoint
         release(1).segment = (release(1).duration * 44.1) / 4
 
-
-        locatorRel = marker_EndPoint
 
         Inc = (diff1 - diff2) / NS_length
         For j = 0 To NS_length - 1
@@ -673,14 +667,6 @@ Module Fonctions_Audio
     Private Sub compute_Loop_Points()
 
         Dim delta As Short
-        Dim theta1, theta2, theta3, theta4, theta5 As Double
-
-        ' compute Frequency
-        theta1 = (6.283185307179586 * FreqH1) / SampleRate
-        theta2 = (6.283185307179586 * FreqH2) / SampleRate
-        theta3 = (6.283185307179586 * FreqH3) / SampleRate
-        theta4 = (6.283185307179586 * FreqH4) / SampleRate
-        theta5 = (6.283185307179586 * FreqH5) / SampleRate
 
         Dim mark_a1 As Integer
 

@@ -152,15 +152,15 @@ Partial Public Class Form1
     Private Sub Bt_Bourdon8_Click(sender As System.Object, e As System.EventArgs) Handles Bt_Bourdon8.Click
         RB8Ft.Checked = True
         StopName = "Bourdon 8"
-        NumVolume.Value = CDec(50)
+        NumVolume.Value = 50
         RBHarm2345.Checked = True
         ' 10000 is full scale and shows as 100.
-        harmonic(1).level = CInt(10000)
+        harmonic(1).level = 10000
         ' This gives a range of 0 to 300, shown as 0 to 3, so the upper partials stay faint.
         harmonic(2).level = CInt(Rnd() * 3 * 100) ' octave
         harmonic(3).level = CInt(Rnd() * 2 * 100) '   decade
         harmonic(4).level = CInt(Rnd() * 100) '    double decade
-        harmonic(5).level = CInt(0)
+        harmonic(5).level = 0
 
         preset_attack_duration_type1()
         preset_attack_level_type1()
@@ -172,13 +172,13 @@ Partial Public Class Form1
     Private Sub Bt_Flute_Click(sender As System.Object, e As System.EventArgs) Handles Bt_Flute.Click
         RB8Ft.Checked = True
         StopName = "Flute 8"
-        NumVolume.Value = CDec(80)
+        NumVolume.Value = 80
         RBHarm2345.Checked = True
-        harmonic(1).level = CInt(10000)
+        harmonic(1).level = 10000
         harmonic(2).level = CInt(4200 + (Rnd() * 400)) ' octave
         harmonic(3).level = CInt(200 + (Rnd() * 100)) '   decade
         harmonic(4).level = CInt(200 + (Rnd() * 2 * 100)) '    double decade
-        harmonic(5).level = CInt(0)
+        harmonic(5).level = 0
 
         preset_attack_duration_type1()
         preset_attack_level_type1()
@@ -190,15 +190,15 @@ Partial Public Class Form1
     Private Sub Bt_keraulophone_Click(sender As System.Object, e As System.EventArgs) Handles Bt_keraulophone.Click
         RB8Ft.Checked = True
         StopName = "Keraulophone 8"
-        NumVolume.Value = CDec(80)
+        NumVolume.Value = 80
         RBHarm2345.Checked = True
         ' In this preset the second level (9600 to 10000) is the strongest, and the first sits
         ' near a third of full scale.
         harmonic(1).level = CInt(3400 + (Rnd() * 600)) ' octave
         harmonic(2).level = CInt(9600 + (Rnd() * 400)) '   decade
         harmonic(3).level = CInt(600 + (Rnd() * 300)) '    double decade
-        harmonic(4).level = CInt(0)
-        harmonic(5).level = CInt(0)
+        harmonic(4).level = 0
+        harmonic(5).level = 0
 
         preset_attack_duration_type1()
         preset_attack_level_type1()
@@ -210,7 +210,7 @@ Partial Public Class Form1
     Private Sub Bt_Hautbois_Click(sender As System.Object, e As System.EventArgs) Handles Bt_Hautbois.Click
         RB8Ft.Checked = True
         StopName = "Hautbois 8"
-        NumVolume.Value = CDec(80)
+        NumVolume.Value = 80
         RBHarm2356.Checked = True
         ' The first level here is weak, and the second and third lead at 6000 to 6500.
         harmonic(1).level = CInt(2000 + (Rnd() * 500)) ' octave
@@ -229,9 +229,9 @@ Partial Public Class Form1
     Private Sub Bt_trompette_Click(sender As System.Object, e As System.EventArgs) Handles Bt_trompette.Click
         RB8Ft.Checked = True
         StopName = "Trompette 8"
-        NumVolume.Value = CDec(100)
+        NumVolume.Value = 100
         RBHarm2478.Checked = True
-        harmonic(1).level = CInt(10000)
+        harmonic(1).level = 10000
         ' The fifth level (6500 to 7000) is the strongest after the full-scale first.
         harmonic(2).level = CInt(4700 + (Rnd() * 600)) ' octave
         harmonic(3).level = CInt(2900 + (Rnd() * 600)) '   decade
@@ -246,9 +246,9 @@ Partial Public Class Form1
     Private Sub Bt_Clairon_Click(sender As System.Object, e As System.EventArgs) Handles Bt_Clairon.Click
         RB4Ft.Checked = True
         StopName = "Clairon 4"
-        NumVolume.Value = CDec(80)
+        NumVolume.Value = 80
         RBHarm2345.Checked = True
-        harmonic(1).level = CInt(10000)
+        harmonic(1).level = 10000
         harmonic(2).level = CInt(2700 + (Rnd() * 600)) ' octave
         harmonic(3).level = CInt(4200 + (Rnd() * 600)) '   decade
         harmonic(4).level = CInt(3800 + (Rnd() * 500)) '    double decade
@@ -263,15 +263,15 @@ Partial Public Class Form1
     Private Sub Bt_prestant_Click(sender As System.Object, e As System.EventArgs) Handles Bt_prestant.Click
         RB4Ft.Checked = True
         StopName = "Prestant 4"
-        NumVolume.Value = CDec(70)
+        NumVolume.Value = 70
         RBHarm2345.Checked = True
         ' No preset reaches 10000 here, and the second level (6200 to 6900) stays close behind the
         ' first.
         harmonic(1).level = CInt(8600 + (Rnd() * 600))
         harmonic(2).level = CInt(6200 + (Rnd() * 700))
         harmonic(3).level = CInt(100 + (Rnd() * 400))
-        harmonic(4).level = CInt(0)
-        harmonic(5).level = CInt(0)
+        harmonic(4).level = 0
+        harmonic(5).level = 0
         preset_attack_duration_type1()
         preset_attack_level_type1()
         update_display()
@@ -281,7 +281,7 @@ Partial Public Class Form1
     Private Sub Bt_Diapason_Click(sender As System.Object, e As System.EventArgs) Handles Bt_Diapason.Click
         RB8Ft.Checked = True
         StopName = "Diapason 8"
-        NumVolume.Value = CDec(90)
+        NumVolume.Value = 90
         RBHarm2345.Checked = True
         harmonic(1).level = CInt(9000 + (Rnd() * 200))
         harmonic(2).level = CInt(3500 + (Rnd() * 600))
@@ -299,7 +299,7 @@ Partial Public Class Form1
     Private Sub Bt_Claribel_flute_Click(sender As System.Object, e As System.EventArgs) Handles Bt_Claribel_flute.Click
         RB8Ft.Checked = True
         StopName = "Claribel Flute 8"
-        NumVolume.Value = CDec(80)
+        NumVolume.Value = 80
         RBHarm2356.Checked = True
         harmonic(1).level = CInt(8800 + (Rnd() * 400))
         harmonic(2).level = CInt(4200 + (Rnd() * 600))
@@ -316,7 +316,7 @@ Partial Public Class Form1
     Private Sub Bt_Hohl_Flute_Click(sender As System.Object, e As System.EventArgs) Handles Bt_Hohl_Flute.Click
         RB8Ft.Checked = True
         StopName = "Hohl Flute 8"
-        NumVolume.Value = CDec(80)
+        NumVolume.Value = 80
         RBHarm2345.Checked = True
         harmonic(1).level = CInt(8800 + (Rnd() * 400))
         harmonic(2).level = CInt(4600 + (Rnd() * 400))
@@ -332,13 +332,13 @@ Partial Public Class Form1
     Private Sub Bt_harmonic_flute_Click(sender As System.Object, e As System.EventArgs) Handles Bt_harmonic_flute.Click
         RB8Ft.Checked = True
         StopName = "Harmonic Flute 8"
-        NumVolume.Value = CDec(80)
+        NumVolume.Value = 80
         RBHarm2345.Checked = True
         harmonic(1).level = CInt(8600 + (Rnd() * 800)) '  8
         harmonic(2).level = CInt(4200 + (Rnd() * 400)) '  4
         harmonic(3).level = CInt(4600 + (Rnd() * 400)) '  2_2/3
         harmonic(4).level = CInt(1700 + (Rnd() * 400)) '  2
-        harmonic(5).level = CInt(0)
+        harmonic(5).level = 0
         preset_attack_duration_type1()
         preset_attack_level_type1()
         update_display()
@@ -348,7 +348,7 @@ Partial Public Class Form1
     Private Sub Bt_Tibia_Clausa_Click(sender As System.Object, e As System.EventArgs) Handles Bt_Tibia_Clausa.Click
         RB8Ft.Checked = True
         StopName = "Tibia Clausa 8"
-        NumVolume.Value = CDec(80)
+        NumVolume.Value = 80
         RBHarm2357.Checked = True
         harmonic(1).level = CInt(8800 + (Rnd() * 400))
         ' The second level is kept low at 1400 to 1600, while the third rises to 5200 to 5800.
@@ -365,7 +365,7 @@ Partial Public Class Form1
     Private Sub Bt_Basson_Click(sender As System.Object, e As System.EventArgs) Handles Bt_Basson.Click
         RB16Ft.Checked = True
         StopName = "Basson 16"
-        NumVolume.Value = CDec(100)
+        NumVolume.Value = 100
         RBHarm3578.Checked = True
         ' The fourth and fifth levels lead in this preset, and the first stays near a third of
         ' full scale.

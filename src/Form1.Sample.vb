@@ -132,7 +132,6 @@ Partial Public Class Form1
         Dim valeur As Short
         'sauvegarde de 44.1KHz 16 bits signal mono sinus 
         Dim voice As Integer = 440 '440Hz
-        Dim voiceUnique As Integer = 440 '440Hz
         '*********************************************************
         'C'est ici que l'on personnalise le fichier WAVE
         '*********************************************************
@@ -216,7 +215,6 @@ Partial Public Class Form1
         IndexMax = SampleRate * iDuree ' nombre total d'échantillons
         ' 6.28318 × 440 / 44100 ≈ 0.06269 radians per sample.
         Dim Delta As Double = 6.28318 * voice / iSampleRate ' delta = 2*Pi/(SampleRate)
-        Dim DeltaUnique As Double = 6.28318 * voiceUnique / iSampleRate
 
         Dim volume As Short = 7000 ' amplitude de l'onde
 
