@@ -671,7 +671,7 @@ Module Fonctions_Audio
         Dim mark_a1 As Integer
 
         Dim value As Short
-        Dim previousnextpoint As Integer
+        Dim previous_start_point As Integer
         delta = 5
         zero_startPoint = 0
 
@@ -690,9 +690,9 @@ Module Fonctions_Audio
                     zero_startPoint = mark_a1
                     ' The sign of the sample before the start records the slope direction; the end
                     ' point is accepted only where its preceding sample has the same sign.
-                    previousnextpoint = waveData(mark_a1 - 1)
+                    previous_start_point = waveData(mark_a1 - 1)
 
-                    Form1.RTBox.Text = Form1.RTBox.Text + "nextpoint value :" + previousnextpoint.ToString + vbCrLf
+                    Form1.RTBox.Text = Form1.RTBox.Text + "nextpoint value :" + previous_start_point.ToString + vbCrLf
                     Form1.RTBox.Text = Form1.RTBox.Text & "loop start : " & mark_a1.ToString & "   value : " & value & "   inc : " & delta & vbCrLf
                     Form1.RTBox.Text = Form1.RTBox.Text + "loop start : " + Hex(zero_startPoint) + "   Value : " + Hex(value) + vbCrLf
 
@@ -705,7 +705,7 @@ Module Fonctions_Audio
 
         ' search loop end point
 
-        Dim next_end_point As Integer
+        Dim previous_end_point As Integer
 
         ' The end search covers a 4410-sample (0.1 s) window ending 8860 samples before the end.
         ' For example, 3 s gives 119030..123440.
@@ -721,14 +721,14 @@ Module Fonctions_Audio
                 value = waveData(mark_a1)
 
                 If value > -(delta) And value < delta Then
-                    next_end_point = waveData(mark_a1 - 1)
+                    previous_end_point = waveData(mark_a1 - 1)
 
                     ' This requires the same sign on both sides, so the waveform leaves the loop
                     ' end in the same direction it enters the loop start. A zero before the start,
                     ' as in a silent sample, gives no direction, and any end point then fits.
-                    If previousnextpoint = 0 Or previousnextpoint < 0 And next_end_point < 0 Or previousnextpoint > 0 And next_end_point > 0 Then
+                    If previous_start_point = 0 Or previous_start_point < 0 And previous_end_point < 0 Or previous_start_point > 0 And previous_end_point > 0 Then
                         zero_endPoint = mark_a1
-                        Form1.RTBox.Text = Form1.RTBox.Text + "previous point value " + next_end_point.ToString + vbCrLf
+                        Form1.RTBox.Text = Form1.RTBox.Text + "previous point value " + previous_end_point.ToString + vbCrLf
                         Form1.RTBox.Text = Form1.RTBox.Text & "loop end : " & mark_a1.ToString & "   value : " & Int(value) & vbCrLf
                         Form1.RTBox.Text = Form1.RTBox.Text + "loop end : " + Hex(zero_endPoint) + "   Value : " + Hex(value) + vbCrLf
                         Exit For

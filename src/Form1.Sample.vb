@@ -346,7 +346,7 @@ Partial Public Class Form1
     ''' release lengths for the note in NumMidiNoteH1.
     ''' </summary>
     Private Sub Create_New_Sample()
-        Dim defaultNote As Double
+        Dim noteFrequency As Double
         Dim j As Object
         Dim noteOffset As Object
         Dim sampleNote As String = ""
@@ -356,8 +356,8 @@ Partial Public Class Form1
         ' Equal temperament with note 69 at freqRoot, each semitone multiplying by 2^(1/12). With
         ' freqRoot 440, note 60 gives 440 × 2^(-9/12) = 261.63. Every harmonic below builds on
         ' that unrounded value.
-        defaultNote = freqRoot * ((1.0594630943592953) ^ noteOffset)
-        TBFreqH1.Text = defaultNote.ToString
+        noteFrequency = freqRoot * ((1.0594630943592953) ^ noteOffset)
+        TBFreqH1.Text = noteFrequency.ToString
 
         ' Pitch class 0 is C, which agrees with note 69 being A (69 Mod 12 = 9).
         Select Case NumMidiNoteH1.Value Mod 12
@@ -393,15 +393,15 @@ Partial Public Class Form1
         LabelFileName.Text = sampleName
         LabelFileName.Refresh()
 
-        TBFreqH1.Text = defaultNote
-        TBFreqH2.Text = defaultNote * harmonic(2).rank
-        TBFreqH3.Text = defaultNote * harmonic(3).rank
-        TBFreqH4.Text = defaultNote * harmonic(4).rank
-        TBFreqH5.Text = defaultNote * harmonic(5).rank
+        TBFreqH1.Text = noteFrequency
+        TBFreqH2.Text = noteFrequency * harmonic(2).rank
+        TBFreqH3.Text = noteFrequency * harmonic(3).rank
+        TBFreqH4.Text = noteFrequency * harmonic(4).rank
+        TBFreqH5.Text = noteFrequency * harmonic(5).rank
         For j = 1 To 5
             ' detune is added to the rank in hundredths, so rank 2 with detune 5 gives 2.05 ×
-            ' defaultNote.
-            harmonic(j).frequency = defaultNote * (harmonic(j).rank + harmonic(j).detune / 100)
+            ' noteFrequency.
+            harmonic(j).frequency = noteFrequency * (harmonic(j).rank + harmonic(j).detune / 100)
             ' Rnd returns values in [0, 1), so modFrequency falls in [0.3, 4.3).
             harmonic(j).modFrequency = Rnd() * 4 + 0.3
         Next
@@ -480,49 +480,49 @@ Partial Public Class Form1
     ''' zero.
     ''' </summary>
     Private Sub compute_Attack_Length(ByVal harm)
-        Dim harmEnvDuration24 As Integer
+        Dim harmEnvDurationSpan As Integer
         If harm = 1 Then
-            harmEnvDuration24 = Convert.ToInt32(NumEnv1Duration96.Value - NumEnv1Duration36.Value)
+            harmEnvDurationSpan = Convert.ToInt32(NumEnv1Duration96.Value - NumEnv1Duration36.Value)
         End If
         If harm = 2 Then
-            harmEnvDuration24 = Convert.ToInt32(NumEnv2Duration96.Value - NumEnv2Duration36.Value)
+            harmEnvDurationSpan = Convert.ToInt32(NumEnv2Duration96.Value - NumEnv2Duration36.Value)
         End If
         If harm = 3 Then
-            harmEnvDuration24 = Convert.ToInt32(NumEnv3Duration96.Value - NumEnv3Duration36.Value)
+            harmEnvDurationSpan = Convert.ToInt32(NumEnv3Duration96.Value - NumEnv3Duration36.Value)
         End If
         If harm = 4 Then
-            harmEnvDuration24 = Convert.ToInt32(NumEnv4Duration96.Value - NumEnv4Duration36.Value)
+            harmEnvDurationSpan = Convert.ToInt32(NumEnv4Duration96.Value - NumEnv4Duration36.Value)
         End If
         If harm = 5 Then
-            harmEnvDuration24 = Convert.ToInt32(NumEnv5Duration96.Value - NumEnv5Duration36.Value)
+            harmEnvDurationSpan = Convert.ToInt32(NumEnv5Duration96.Value - NumEnv5Duration36.Value)
         End If
         ' Counts the semitones below note 96 and must fit a Byte. A note above 96 makes 96 -
         ' noteMidi negative, and the conversion throws OverflowException.
         Dim numDemiTons As Byte = 96 - noteMidi
-        Dim pas24mS As Object = harmEnvDuration24 / 60
+        Dim pasDemiTon As Object = harmEnvDurationSpan / 60
         ' Equal settings at 36 and 96 give a zero step. The method then returns without touching
         ' attack(harm).duration or its text box, so the previous value stays.
-        If pas24mS = 0 Then Exit Sub
+        If pasDemiTon = 0 Then Exit Sub
         If harm = 1 Then
             ' Int rounds toward negative infinity, so a fractional result drops to the whole
             ' number below.
-            attack(1).duration = Int(NumEnv1Duration96.Value - (pas24mS * numDemiTons))
+            attack(1).duration = Int(NumEnv1Duration96.Value - (pasDemiTon * numDemiTons))
             TBEnv1Duration.Text = attack(1).duration.ToString()
         End If
         If harm = 2 Then
-            attack(2).duration = Int(NumEnv2Duration96.Value - (pas24mS * numDemiTons))
+            attack(2).duration = Int(NumEnv2Duration96.Value - (pasDemiTon * numDemiTons))
             TBEnv2Duration.Text = attack(2).duration.ToString()
         End If
         If harm = 3 Then
-            attack(3).duration = Int(NumEnv3Duration96.Value - (pas24mS * numDemiTons))
+            attack(3).duration = Int(NumEnv3Duration96.Value - (pasDemiTon * numDemiTons))
             TBEnv3Duration.Text = attack(3).duration.ToString()
         End If
         If harm = 4 Then
-            attack(4).duration = Int(NumEnv4Duration96.Value - (pas24mS * numDemiTons))
+            attack(4).duration = Int(NumEnv4Duration96.Value - (pasDemiTon * numDemiTons))
             TBEnv4Duration.Text = attack(4).duration.ToString()
         End If
         If harm = 5 Then
-            attack(5).duration = Int(NumEnv5Duration96.Value - (pas24mS * numDemiTons))
+            attack(5).duration = Int(NumEnv5Duration96.Value - (pasDemiTon * numDemiTons))
             TBenv5Duration.Text = attack(5).duration.ToString()
         End If
     End Sub
@@ -536,9 +536,9 @@ Partial Public Class Form1
         Dim harmEnvDurationH1 As Integer
         harmEnvDurationH1 = Convert.ToInt32(NumH1Release96.Value - NumH1Release36.Value)
         Dim numDemiTons As Byte = 96 - noteMidi
-        Dim pas24mS As Object = harmEnvDurationH1 / 60
-        If pas24mS = 0 Then Exit Sub
-        release(1).duration = NumH1Release96.Value - (pas24mS * numDemiTons)
+        Dim pasDemiTon As Object = harmEnvDurationH1 / 60
+        If pasDemiTon = 0 Then Exit Sub
+        release(1).duration = NumH1Release96.Value - (pasDemiTon * numDemiTons)
         release(2).duration = release(1).duration
         release(3).duration = release(1).duration
         release(4).duration = release(1).duration
