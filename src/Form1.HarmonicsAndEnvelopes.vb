@@ -94,7 +94,7 @@ Partial Public Class Form1
         ' CheckedChanged fires for the button being cleared as well as the one being set. One
         ' click therefore runs this twice: first it reapplies the old set's ranks and rebuilds,
         ' then it applies the new set and rebuilds again. Harmonic 1's rank is never changed here.
-        Dim senderName As Object = sender.name
+        Dim senderName As Object = sender.Name
 
         If senderName = "RBHarm2345" Then
             harmonic(2).rank = 2 : harmonic(3).rank = 3 : harmonic(4).rank = 4 : harmonic(5).rank = 5
@@ -161,7 +161,7 @@ Partial Public Class Form1
     Handles NumModH1Level.ValueChanged, NumModH2Level.ValueChanged, NumModH3Level.ValueChanged
         ' The sender's Name is read late-bound and matched as a string. Only H1 to H3 have
         ' modulation level controls.
-        Dim senderName As Object = sender.name
+        Dim senderName As Object = sender.Name
 
         If senderName = "NumModH1Level" Then
             harmonic(1).modLevel = NumModH1Level.Value

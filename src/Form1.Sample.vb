@@ -595,7 +595,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Footage_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB16Ft.CheckedChanged, RB8Ft.CheckedChanged, RB2Ft.CheckedChanged, RB4Ft.CheckedChanged, RB32Ft.CheckedChanged, RB513Ft.CheckedChanged, RB1Ft.CheckedChanged, RB113Ft.CheckedChanged, RB223Ft.CheckedChanged, RB135Ft.CheckedChanged, RB315Ft.CheckedChanged, RB1023Ft.CheckedChanged, RB117Ft.CheckedChanged
         ' Select the default base frequency depending of the footage
-        Select Case sender.name
+        Select Case sender.Name
             Case "RB32Ft"
                 freqRoot = 110
             Case "RB16Ft"
