@@ -8,13 +8,7 @@ Public Class SampleFileTests
     Private Shared Sub AssertSampleFile(ByVal fileName As String, ByVal seconds As Integer)
         Dim data() As Byte = File.ReadAllBytes(fileName)
         Dim dataSize As Integer = 2 * 44100 * seconds
-        Assert.Equal("RIFF", TextAt(data, 0))
-        Assert.Equal(data.Length - 8, Int32At(data, 4))
-        Assert.Equal("WAVEfmt ", TextAt(data, 8) & TextAt(data, 12))
-        Assert.Equal({16, 65537, 44100, 88200, 1048578},
-                     {Int32At(data, 16), Int32At(data, 20), Int32At(data, 24), Int32At(data, 28), Int32At(data, 32)})
-        Assert.Equal("data", TextAt(data, 36))
-        Assert.Equal(dataSize, Int32At(data, 40))
+        AssertHeader(data, 1, 44100, 16, dataSize, 68 + 36)
         For k As Integer = 0 To dataSize \ 2 - 1 Step 997
             Assert.Equal(waveData(k), Int16At(data, 44 + 2 * k))
         Next
@@ -29,7 +23,6 @@ Public Class SampleFileTests
         Assert.Equal(28, Int32At(data, cue + 4))
         Assert.Equal(marker_EndPoint, Int32At(data, cue + 16))
         Assert.Equal(marker_EndPoint, Int32At(data, cue + 32))
-        Assert.Equal(cue + 36, data.Length)
     End Sub
 
     <Fact>

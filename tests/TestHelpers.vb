@@ -52,6 +52,24 @@ Module TestHelpers
         Return closed
     End Function
 
+    ''' <summary>
+    ''' Checks the canonical 44-byte WAV header and that the file ends after the data and the
+    ''' chunksAfterData bytes of chunks that follow it.
+    ''' </summary>
+    Sub AssertHeader(ByVal data() As Byte, ByVal channels As Short, ByVal rate As Integer, ByVal bits As Short, ByVal dataSize As Integer,
+                      Optional ByVal chunksAfterData As Integer = 0)
+        Assert.Equal("RIFF", TextAt(data, 0))
+        Assert.Equal(dataSize + 36 + chunksAfterData, Int32At(data, 4))
+        Assert.Equal("WAVEfmt ", TextAt(data, 8) & TextAt(data, 12))
+        Assert.Equal(16, Int32At(data, 16))
+        Assert.Equal({1S, channels}, {Int16At(data, 20), Int16At(data, 22)})
+        Assert.Equal({rate, rate * channels * bits \ 8}, {Int32At(data, 24), Int32At(data, 28)})
+        Assert.Equal({CShort(channels * bits / 8), bits}, {Int16At(data, 32), Int16At(data, 34)})
+        Assert.Equal("data", TextAt(data, 36))
+        Assert.Equal(dataSize, Int32At(data, 40))
+        Assert.Equal(44 + dataSize + chunksAfterData, data.Length)
+    End Sub
+
     Function Int32At(ByVal data() As Byte, ByVal offset As Integer) As Integer
         Return BitConverter.ToInt32(data, offset)
     End Function

@@ -11,19 +11,6 @@ Public Class TestToneTests
         Return IO.File.ReadAllBytes(file)
     End Function
 
-    Private Shared Sub AssertHeader(ByVal data() As Byte, ByVal channels As Short, ByVal rate As Integer, ByVal bits As Short, ByVal dataSize As Integer)
-        Assert.Equal("RIFF", TextAt(data, 0))
-        Assert.Equal(dataSize + 36, Int32At(data, 4))
-        Assert.Equal("WAVEfmt ", TextAt(data, 8) & TextAt(data, 12))
-        Assert.Equal(16, Int32At(data, 16))
-        Assert.Equal({1S, channels}, {Int16At(data, 20), Int16At(data, 22)})
-        Assert.Equal({rate, dataSize}, {Int32At(data, 24), Int32At(data, 28)})
-        Assert.Equal({CShort(channels * bits / 8), bits}, {Int16At(data, 32), Int16At(data, 34)})
-        Assert.Equal("data", TextAt(data, 36))
-        Assert.Equal(dataSize, Int32At(data, 40))
-        Assert.Equal(44 + dataSize, data.Length)
-    End Sub
-
     <Fact>
     Public Sub SinusStereo8WritesOneSecondOf500And800Hz()
         WithForm1(
